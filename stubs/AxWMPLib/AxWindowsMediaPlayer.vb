@@ -65,7 +65,7 @@ Namespace AxWMPLib
         ''' <summary>After a close the last file starts again; at its end it starts from 0:00.</summary>
         Friend Sub Play()
             If lastPath Is Nothing Then Return
-            If Not opened Then URL = lastPath
+            opened = True
             If clock.Elapsed >= length Then clock.Reset()
             clock.Start()
         End Sub
