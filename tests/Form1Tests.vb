@@ -228,6 +228,21 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub TheDefaultColourIsSavedForTheNextStart()
+        ' Mono keeps user.config under XDG_DATA_HOME: here, this test's own folder, with none saved yet.
+        Dim data = Environment.GetEnvironmentVariable("XDG_DATA_HOME")
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", folder)
+        Try
+            Dim settings As New CD_PLAYER.My.MySettings()
+            Assert.Equal(Drawing.Color.DimGray, settings.BgColor)
+            settings.Save()
+            Assert.Equal(Drawing.Color.DimGray, New CD_PLAYER.My.MySettings().BgColor)
+        Finally
+            Environment.SetEnvironmentVariable("XDG_DATA_HOME", data)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub GuidanceInJapaneseRelabelsAndBack()
         MakeDisc(5)
         Start()

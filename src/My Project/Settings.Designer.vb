@@ -42,5 +42,12 @@ Namespace My
         ' Mono's data binding follows a source through its <name>Changed event, not PropertyChanged:
         ' without it the form's BackColor, bound to BgColor too, would not follow the panel's.
         Public Event BgColorChanged As Global.System.EventHandler
+
+        ' Mono saves a setting still at its default as an empty value, which reads back as no colour:
+        ' setting it first makes the save write "DimGray".
+        Public Overrides Sub Save()
+            Me("BgColor") = BgColor
+            MyBase.Save()
+        End Sub
     End Class
 End Namespace
