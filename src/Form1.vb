@@ -29,16 +29,18 @@ Public Class Form1
             AxWindowsMediaPlayer1.settings.mute = False
             AxWindowsMediaPlayer1.settings.volume = 25
             AxWindowsMediaPlayer1.URL = ListBox1.SelectedItem
-            ' A disc with no files leaves no item 0, and this line throws.
-            ListBox1.SelectedItem = ListBox1.Items.Item(0)
-            ' Setting the ListBox2 selection raises ListBox2_SelectedIndexChanged, which loads
-            ' ListBox1's path at the same index into the player; with autoStart on, the first
-            ' track starts playing here.
-            ListBox2.SelectedItem = ListBox2.Items.Item(0)
-            ' Shows a 1-based track number: index 0 shows "1", index 11 shows "12".
-            TextBox1.Text = ListBox1.SelectedIndex + 1
-            TextBox2.Text = Path.GetFileNameWithoutExtension(ListBox1.SelectedItem) ' name, not extension
-            Timer1.Enabled = True
+            ' A disc with no files leaves no item 0, so nothing is selected and nothing plays.
+            If ListBox1.Items.Count > 0 Then
+                ListBox1.SelectedItem = ListBox1.Items.Item(0)
+                ' Setting the ListBox2 selection raises ListBox2_SelectedIndexChanged, which loads
+                ' ListBox1's path at the same index into the player; with autoStart on, the first
+                ' track starts playing here.
+                ListBox2.SelectedItem = ListBox2.Items.Item(0)
+                ' Shows a 1-based track number: index 0 shows "1", index 11 shows "12".
+                TextBox1.Text = ListBox1.SelectedIndex + 1
+                TextBox2.Text = Path.GetFileNameWithoutExtension(ListBox1.SelectedItem) ' name, not extension
+                Timer1.Enabled = True
+            End If
 
         ElseIf Directory.Exists("D:") = False Then
             ' PlayButton_Click checks for this exact text to know it must read the drive again.
@@ -99,11 +101,14 @@ Public Class Form1
                 AxWindowsMediaPlayer1.settings.mute = False
                 AxWindowsMediaPlayer1.settings.volume = 25
                 AxWindowsMediaPlayer1.URL = ListBox1.SelectedItem
-                ListBox1.SelectedItem = ListBox1.Items.Item(0)
-                ListBox2.SelectedItem = ListBox2.Items.Item(0)
-                TextBox1.Text = ListBox1.SelectedIndex + 1
-                TextBox2.Text = Path.GetFileNameWithoutExtension(ListBox1.SelectedItem) ' name, not extension
-                Timer1.Enabled = True
+                ' An empty disc leaves NO DISC shown, so PLAY reads the drive again next time.
+                If ListBox1.Items.Count > 0 Then
+                    ListBox1.SelectedItem = ListBox1.Items.Item(0)
+                    ListBox2.SelectedItem = ListBox2.Items.Item(0)
+                    TextBox1.Text = ListBox1.SelectedIndex + 1
+                    TextBox2.Text = Path.GetFileNameWithoutExtension(ListBox1.SelectedItem) ' name, not extension
+                    Timer1.Enabled = True
+                End If
 
             ElseIf Directory.Exists("D:") = False Then
                 TextBox2.Text = "NO DISC"
@@ -172,6 +177,10 @@ Public Class Form1
                 End If
             End If
         End If
+        ' STOP clears the URL, so the selected file is loaded again here and starts from its beginning.
+        If AxWindowsMediaPlayer1.URL = "" Then
+            AxWindowsMediaPlayer1.URL = ListBox1.SelectedItem
+        End If
         ' Resumes a paused file or starts the loaded one. Timer1 is re-armed so the length box is
         ' refreshed.
         If AxWindowsMediaPlayer1.playState = WMPPlayState.wmppsStopped Then 'wmpstop = 1
@@ -206,9 +215,9 @@ Public Class Form1
     End Sub
 
     Private Sub ForwardButton_Click(sender As System.Object, e As System.EventArgs) Handles FORWARDToolStripMenuItem.Click, ForwardButton.Click
-        ' TextBox1 holds the 1-based track number as text, and VB compares it with the integer
-        ' count, e.g. "12" = 12 on the last of 12 files.
-        If TextBox1.Text = ListBox2.Items.Count Then
+        ' TextBox1 holds the 1-based track number as text, and Val compares it with the integer
+        ' count, e.g. "12" = 12 on the last of 12 files; with no disc, "" reads as 0 = 0.
+        If Val(TextBox1.Text) = ListBox2.Items.Count Then
             ListBox2.SelectedIndex = ListBox2.SelectedIndex 'do nothing at last state of listing, touch element index of ListBox2
         Else
             ' Moving the selection loads and starts the next file through
@@ -221,8 +230,8 @@ Public Class Form1
     End Sub
 
     Private Sub BackButton_Click(sender As System.Object, e As System.EventArgs) Handles BACKToolStripMenuItem.Click, BackButton.Click
-        ' Index 0 is the first track, so Back does not move from there.
-        If ListBox2.SelectedIndex = 0 Then
+        ' Index 0 is the first track, and -1 is no disc, so Back does not move from there.
+        If ListBox2.SelectedIndex <= 0 Then
             ListBox2.SelectedIndex = ListBox2.SelectedIndex 'do nothing at the beginning of listing(0, zero), touch element index of ListBox2
         Else
             ' Moving the selection loads and starts the previous file through

@@ -35,10 +35,16 @@ Public Class Form1Tests
         Next
     End Sub
 
+    ''' <summary>Starts Form1; an exception in Form1_Load reaches Application.ThreadException, and fails here.</summary>
     Private Sub Start()
+        Dim failure As Exception = Nothing
+        Dim handler As ThreadExceptionEventHandler = Sub(sender, e) failure = e.Exception
+        AddHandler Application.ThreadException, handler
         form = New Form1()
         form.Show()
         Application.DoEvents()
+        RemoveHandler Application.ThreadException, handler
+        Assert.Null(failure)
     End Sub
 
     ''' <summary>Pumps the message loop until the condition holds, or fails after the timeout.</summary>
@@ -86,6 +92,13 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub StartWithAnEmptyDiscListsNothing()
+        MakeDisc()
+        Start()
+        Assert.Empty(form.ListBox2.Items)
+    End Sub
+
+    <Fact>
     Public Sub StartWithNoDiscSaysNoDiscUntilPlayFindsOne()
         Start()
         Assert.Equal("NO DISC", form.TextBox2.Text)
@@ -94,6 +107,10 @@ Public Class Form1Tests
         form.PlayButton.PerformClick()
         Assert.Equal("NO DISC", form.TextBox2.Text)
         Assert.Equal(WMPLib.WMPPlayState.wmppsUndefined, State)
+        ' An empty disc keeps NO DISC, so the next PLAY reads the drive again.
+        MakeDisc()
+        form.PlayButton.PerformClick()
+        Assert.Equal("NO DISC", form.TextBox2.Text)
 
         MakeDisc(3, 4)
         form.PlayButton.PerformClick()

@@ -62,10 +62,9 @@ Namespace AxWMPLib
             End Get
         End Property
 
-        ''' <summary>After a close the last file starts again; at its end it starts from 0:00.</summary>
+        ''' <summary>With no file loaded (as after a close) it does nothing; at a file's end it starts from 0:00.</summary>
         Friend Sub Play()
-            If lastPath Is Nothing Then Return
-            opened = True
+            If Not opened Then Return
             If clock.Elapsed >= length Then clock.Reset()
             clock.Start()
         End Sub
